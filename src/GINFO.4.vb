@@ -247,8 +247,6 @@ Partial Public Class GINFO
                     LstV.Items.Add(Namen(p))
                 End If
 
-                LblMinus.Text = LstV.Items.Count
-
             End If
 
 
@@ -277,11 +275,13 @@ Partial Public Class GINFO
 
                     LstVorschau.Items.Add(Tag1 & Namen(p))
                     LstR.Items.Add(Namen(p))
-                    LblPlus.Text = LstR.Items.Count
                 End If
             End If
 
         Next p
+
+        LblMinus.Text = LstV.Items.Count
+        LblPlus.Text = LstR.Items.Count
 
         z = DatVario
 
