@@ -23,7 +23,7 @@ Public Class Aufgaben
 
     <Fact>
     Public Sub Einfuegen_schreibt_den_Satz_in_Liste_und_Datei()
-        Starten(Satz(#4/3/1985#, "Clara Schmidt"), Satz(#7/9/1970#, "Dieter Roth"))
+        Starten(ZweiSaetze)
         Fenster.BtnDaten.PerformClick()
 
         Fenster.TFName.Text = "Emil Weiß"
@@ -37,7 +37,7 @@ Public Class Aufgaben
 
     <Fact>
     Public Sub Einfuegen_ohne_Name_oder_mit_falschem_Datum_aendert_nichts()
-        Starten(Satz(#4/3/1985#, "Clara Schmidt"), Satz(#7/9/1970#, "Dieter Roth"))
+        Starten(ZweiSaetze)
         Dim vorher = Datei()
         Fenster.BtnDaten.PerformClick()
 
@@ -53,7 +53,7 @@ Public Class Aufgaben
 
     <Fact>
     Public Sub Editieren_ersetzt_den_gesuchten_Satz()
-        Starten(Satz(#4/3/1985#, "Clara Schmidt"), Satz(#7/9/1970#, "Dieter Roth"))
+        Starten(ZweiSaetze)
         Fenster.BtnDaten.PerformClick()
         Fenster.TSuch.Text = "roth"
         Fenster.BtnSuch.PerformClick()
@@ -72,7 +72,7 @@ Public Class Aufgaben
 
     <Fact>
     Public Sub Cancel_beim_Editieren_stellt_den_Satz_wieder_her()
-        Starten(Satz(#4/3/1985#, "Clara Schmidt"), Satz(#7/9/1970#, "Dieter Roth"))
+        Starten(ZweiSaetze)
         Fenster.BtnDaten.PerformClick()
         Fenster.TSuch.Text = "clara"
         Fenster.BtnSuch.PerformClick()
@@ -89,7 +89,7 @@ Public Class Aufgaben
 
     <Fact>
     Public Sub Loeschen_entfernt_den_gewaehlten_Satz_nach_Ja()
-        Starten(Satz(#4/3/1985#, "Clara Schmidt"), Satz(#7/9/1970#, "Dieter Roth"))
+        Starten(ZweiSaetze)
         Fenster.BtnDaten.PerformClick()
         Assert.False(Antworten(True, Sub() Fenster.BtnLöschen.PerformClick()))
 
@@ -103,7 +103,7 @@ Public Class Aufgaben
 
     <Fact>
     Public Sub Alle_loeschen_leert_Liste_und_Datei_nur_nach_Ja()
-        Starten(Satz(#4/3/1985#, "Clara Schmidt"), Satz(#7/9/1970#, "Dieter Roth"))
+        Starten(ZweiSaetze)
         Fenster.BtnDaten.PerformClick()
 
         Assert.True(Antworten(False, Sub() Fenster.BtnAllesLöschen.PerformClick()))
@@ -211,7 +211,7 @@ Public Class Aufgaben
     Public Sub Menue_oeffnet_Info_und_Hilfe_und_beendet()
         Dim tag As New Date(Heute.Year, 6, 15)
         If tag = Heute Then tag = tag.AddDays(1)
-        Starten(Satz(#4/3/1985#, "Clara Schmidt"), Satz(#7/9/1970#, "Dieter Roth"))
+        Starten(ZweiSaetze)
         Blaettern(tag)
 
         Fenster.BeendenToolStripMenuItem.PerformClick()

@@ -26,6 +26,9 @@ Public MustInherit Class Programm
         Return geburt.ToString("dd.MM.yyyy") & "     " & name
     End Function
 
+    ''' <summary>Two plain records, for the jobs that need no particular dates.</summary>
+    Protected Shared ReadOnly ZweiSaetze As String() = {Satz(#4/3/1985#, "Clara Schmidt"), Satz(#7/9/1970#, "Dieter Roth")}
+
     Protected Sub Starten(ParamArray saetze As String())
         File.WriteAllLines(DatPfad, saetze, Encoding.Default)
         Fenster = My.MyProject.Forms.GINFO

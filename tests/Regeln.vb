@@ -7,7 +7,7 @@ Public Class Regeln
 
     <Fact>
     Public Sub Sternzeichen_an_den_Grenzen_und_ueber_den_Jahreswechsel()
-        Starten(Satz(#4/3/1985#, "Clara Schmidt"), Satz(#7/9/1970#, "Dieter Roth"))
+        Starten(ZweiSaetze)
         Dim grenzen = {"01.01. Steinbock", "20.01. Steinbock", "21.01. Wassermann", "19.02. Wassermann",
                        "20.02. Fische", "20.03. Fische", "21.03. Widder", "20.04. Widder", "21.04. Stier",
                        "20.05. Stier", "21.05. Zwilling", "21.06. Zwilling", "22.06. Krebs", "22.07. Krebs",

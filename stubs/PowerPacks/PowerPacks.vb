@@ -14,7 +14,6 @@ Namespace Microsoft.VisualBasic.PowerPacks
 
     Public MustInherit Class Shape
         Private _location As Point
-        Private _size As Size
         Friend Container As ShapeContainer
 
         Public Property Name As String
@@ -22,6 +21,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
         Public Property BackColor As Color = SystemColors.Control
         Public Property BackStyle As BackStyle = BackStyle.Transparent
         Public Property FillGradientColor As Color
+        Public Property Size As Size
 
         Public Property Location As Point
             Get
@@ -29,16 +29,6 @@ Namespace Microsoft.VisualBasic.PowerPacks
             End Get
             Set(value As Point)
                 _location = value
-                If Container IsNot Nothing Then Container.Invalidate()
-            End Set
-        End Property
-
-        Public Property Size As Size
-            Get
-                Return _size
-            End Get
-            Set(value As Size)
-                _size = value
                 If Container IsNot Nothing Then Container.Invalidate()
             End Set
         End Property
