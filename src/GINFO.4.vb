@@ -144,7 +144,8 @@ Partial Public Class GINFO
 
             '*******************************
 
-            WDT(p) = tMonat(p) & Date.Now.Year
+            ' DateSerial moves 29 February to 1 March in a year without that day.
+            WDT(p) = DateSerial(ZJahr, GebMonat(p), Tag(p))
 
 
             ' Weeks start on Monday, and week 1 is the first with at least four days in the new
@@ -218,9 +219,11 @@ Partial Public Class GINFO
             End If
 
 
-            ' Positive means the birthday is still ahead of the selected date this year, negative
-            ' means it has passed.
+            ' Positive means the birthday is still ahead of the selected date, negative means it
+            ' has passed. A birthday across the turn of the year counts in the neighbouring year.
             DateDiff(p) = DateAndTime.DateDiff("d", Datum, WDT(p))
+            If DateDiff(p) > 182 Then DateDiff(p) = DateAndTime.DateDiff("d", Datum, WDT(p).AddYears(-1))
+            If DateDiff(p) < -182 Then DateDiff(p) = DateAndTime.DateDiff("d", Datum, WDT(p).AddYears(1))
 
             tempxx = "  " & "Geburtstag hat    -> "
             xT = " Tagen      :"
@@ -441,8 +444,7 @@ Partial Public Class GINFO
         If ValidDatum = True Then
             '** Gültiges Datum einfügen
         Else
-            ' Invalid input is dropped only when no edit is pending. During an edit the record is
-            ' built from the fields as they are.
+            ' Invalid input is dropped. During an edit the pending record is put back unchanged.
             If Editsatz = "" Then
                 Exit Sub
             End If
@@ -453,6 +455,7 @@ Partial Public Class GINFO
         ' Five spaces separate date and name. Berechnen and Edit rely on the date filling the
         ' first ten characters.
         sXin = TGeburtsdatum.Text & "     " & TFName.Text
+        If ValidDatum = False Then sXin = Editsatz
         ' Listbox1 füllen und sortieren
 
         If Not LstAll.Items.Contains(sXin) Then
@@ -558,6 +561,7 @@ Partial Public Class GINFO
         ' MultiSimple lets every record with that day stay selected at once.
         LstAll.SelectionMode = SelectionMode.MultiSimple
         LstAll.ClearSelected()
+        LstFound.Items.Clear()
 
 
         For i As Integer = 0 To LstAll.Items.Count - 1

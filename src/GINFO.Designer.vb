@@ -944,7 +944,7 @@ Partial Class GINFO
         Me.Label21.Name = "Label21"
         Me.Label21.Size = New System.Drawing.Size(60, 15)
         Me.Label21.TabIndex = 47
-        Me.Label21.Text = "24.08.-23.094"
+        Me.Label21.Text = "24.08.-23.09"
         Me.Label21.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Label25
@@ -1059,7 +1059,7 @@ Partial Class GINFO
         '
         'PictureBox12
         '
-        Me.PictureBox12.Image = My.Resources.Resources.jungfrau
+        Me.PictureBox12.Image = My.Resources.Resources.fische
         Me.PictureBox12.Location = New System.Drawing.Point(446, 130)
         Me.PictureBox12.Name = "PictureBox12"
         Me.PictureBox12.Size = New System.Drawing.Size(16, 16)
@@ -1079,7 +1079,7 @@ Partial Class GINFO
         '
         'PictureBox13
         '
-        Me.PictureBox13.Image = My.Resources.Resources.loewe
+        Me.PictureBox13.Image = My.Resources.Resources.wassermann
         Me.PictureBox13.Location = New System.Drawing.Point(445, 108)
         Me.PictureBox13.Name = "PictureBox13"
         Me.PictureBox13.Size = New System.Drawing.Size(16, 16)
@@ -1099,7 +1099,7 @@ Partial Class GINFO
         '
         'PictureBox14
         '
-        Me.PictureBox14.Image = My.Resources.Resources.krebs
+        Me.PictureBox14.Image = My.Resources.Resources.steinbock
         Me.PictureBox14.Location = New System.Drawing.Point(445, 86)
         Me.PictureBox14.Name = "PictureBox14"
         Me.PictureBox14.Size = New System.Drawing.Size(16, 16)

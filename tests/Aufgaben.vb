@@ -85,6 +85,14 @@ Public Class Aufgaben
         Assert.Equal(2, Liste.Items.Count)
         Assert.Equal("", Fenster.TFName.Text)
         Assert.Equal({"03.04.1985     Clara Schmidt", "09.07.1970     Dieter Roth"}, Datei())
+
+        ' Einfügen with an invalid date puts the record back unchanged, as cancel does.
+        Fenster.TSuch.Text = "clara"
+        Fenster.BtnSuch.PerformClick()
+        Fenster.BtnEdit.PerformClick()
+        Fenster.TGeburtsdatum.Text = ""
+        Fenster.BtnEinügen.PerformClick()
+        Assert.Equal({"03.04.1985     Clara Schmidt", "09.07.1970     Dieter Roth"}, Datei())
     End Sub
 
     <Fact>
@@ -152,7 +160,8 @@ Public Class Aufgaben
     Public Sub Schiebebalken_rechnet_fuer_den_Tag_und_Aktuelles_Datum_kehrt_zurueck()
         Dim tag As New Date(Heute.Year, 3, 1)
         If tag = Heute Then tag = tag.AddDays(1)
-        Starten(Satz(tag.AddYears(-20), "Clara Schmidt"), Satz(#7/9/1970#, "Dieter Roth"))
+        ' A birthday on 29 February is counted in years without that day too.
+        Starten(Satz(tag.AddYears(-20), "Clara Schmidt"), Satz(#7/9/1970#, "Dieter Roth"), Satz(#2/29/2000#, "Lea Schaltjahr"))
 
         Blaettern(tag)
         Assert.Equal(tag.Day.ToString(), Fenster.LblDatum.Text)

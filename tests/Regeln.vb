@@ -46,7 +46,7 @@ Public Class Regeln
         Dim tag As New Date(Heute.Year, 6, 15)
         Starten(Satz(tag.AddDays(1).AddYears(-30), "Morgen"), Satz(tag.AddDays(-1).AddYears(-30), "Gestern"),
                 Satz(tag.AddDays(3).AddYears(-30), "Drei"), Satz(tag.AddDays(-4).AddYears(-30), "Vier"),
-                Satz(tag.AddDays(6).AddYears(-30), "Sechs"))
+                Satz(tag.AddDays(6).AddYears(-30), "Sechs"), Satz(#1/2/1990#, "Januar"), Satz(#12/30/1980#, "Dezember"))
         Blaettern(tag)
         Assert.Equal({"  Geburtstag hat    ->         morgen      :   Morgen",
                       "  Geburtstag hatte ->         gestern      :   Gestern",
@@ -55,6 +55,17 @@ Public Class Regeln
                      Fenster.LstVorschau.Items.Cast(Of String)().OrderBy(Function(s) s))
         Assert.Equal("2", Fenster.LblMinus.Text)
         Assert.Equal("2", Fenster.LblPlus.Text)
+
+        ' Across the turn of the year.
+        Blaettern(New Date(Heute.Year, 12, 29))
+        Assert.Equal({"  Geburtstag hat    ->         morgen      :   Dezember",
+                      "  Geburtstag hat    ->    in 4 Tagen      :   Januar"},
+                     Fenster.LstVorschau.Items.Cast(Of String)().OrderBy(Function(s) s))
+
+        Blaettern(New Date(Heute.Year, 1, 3))
+        Assert.Equal({"  Geburtstag hatte ->         gestern      :   Januar",
+                      "  Geburtstag hatte -> vor  4 Tagen     :   Dezember"},
+                     Fenster.LstVorschau.Items.Cast(Of String)().OrderBy(Function(s) s))
     End Sub
 
     <Fact>
