@@ -7,7 +7,6 @@ Partial Public Class GINFO
     ''' </summary>
     Private Sub Berechnen() ' Haupt -Methode fuer Liste u. u. alle Berechnungen  zusammenfassen
 
-        Dim ALT(1000) As Integer
         Dim Datum As Date
         Dim Alter2(1000) As String
 
@@ -15,20 +14,15 @@ Partial Public Class GINFO
 
         Dim DateDiff(1000) As String          'Differenz in Tagen
         Dim Namen(1000) As String
-        Dim Datstring(10000) As String
         Dim Wkdate(1000) As String
         Dim WDate As String
         Dim GebMonat(1000) As String
-        Dim vjahr(1000) As String
         Dim Tag(1000) As String
         Dim Datum1(1000) As Date
         Dim tMonat(1000) As String
-        Dim T As String
         Dim ZJahr As String
-        Dim KWD(1000) As String
 
         Dim tempxx As String
-        Dim xx As String
         Dim x1 As String
         Dim STag As String
         Dim xT As String
@@ -36,8 +30,6 @@ Partial Public Class GINFO
         Dim vKW(1000) As String
         Dim Tag1 As String
         Dim zEinsShort(1000) As String
-        Dim zStern As String
-        Dim z As Date
         Dim o As String
         Dim ZT As Integer
 
@@ -73,7 +65,6 @@ Partial Public Class GINFO
         LblJubilare.Text = "Jubiläen" & " " & Datum.Year
         LblWochentag.Text = Datum.ToString("dddd")
         ZJahr = Datum.Year
-        tempxx = Datum.Year
 
         Monat = Datum.ToString("MM")
 
@@ -130,7 +121,6 @@ Partial Public Class GINFO
 
             Datum1(p) = SDat(p)
 
-            Datstring(p) = CStr(Datum1(p).Year)
 
 
 
@@ -140,7 +130,7 @@ Partial Public Class GINFO
 
             ' Age is only the current year minus the birth year, so it is the age reached this
             ' year even before the birthday. It uses the real year, not the selected date's year.
-            Alter2(p) = Val(Year(Now()) - Datstring(p))
+            Alter2(p) = Year(Now()) - Datum1(p).Year
 
             '*******************************
 
@@ -183,20 +173,12 @@ Partial Public Class GINFO
             '******************    ******************
 
 
-            xx = ""
-            x1 = ""
-
-            If Alter2(p) < 10 Then
-                x1 = "0"
-            End If
-
             If GebMonat(p) = Monat Then
                 LstMonat.Items.Add(Tag(p) & ".    " & Alter2(p) & ".Geb.  " & Namen(p))
 
             End If
 
             Wkdate(p) = WDT(p).ToString("ddd")
-            T = " "
 
             ' The week is recomputed from Datum on every pass, so VWoche is added to a fresh value
             ' and does not pile up over the records.
@@ -286,11 +268,9 @@ Partial Public Class GINFO
         LblMinus.Text = LstV.Items.Count
         LblPlus.Text = LstR.Items.Count
 
-        z = DatVario
-
         ' Sternzeichen
 
-        Select Case z
+        Select Case Datum
             Case CDate("21.03." & ZJahr) To CDate("20.04." & ZJahr)
                 TsternZ.Text = "Widder"
                 PIcSternZ.Image = My.Resources.widder

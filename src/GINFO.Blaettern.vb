@@ -1,9 +1,3 @@
-Imports System
-Imports Microsoft.Win32
-Imports System.Environment
-Imports Microsoft.VisualBasic.PowerPacks
-
-
 Partial Public Class GINFO
     Inherits System.Windows.Forms.Form
 
@@ -38,7 +32,7 @@ Partial Public Class GINFO
 
     Private Sub PicBoxWR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicBoxWR.Click
 
-        Dim Jahr As String = Date.Now.Year
+        Dim Jahr As Integer = Date.Now.Year
         Dim WeekCount_nYear As Integer
         WeekCount_nYear = WeekCount(Jahr)
 

@@ -1,8 +1,6 @@
 Partial Public Class GINFO
     Inherits System.Windows.Forms.Form
 
-    Private Property vbKeyReturn As Integer
-
     ''' <summary>
     ''' Each activation refreshes the calendar's today mark, so it stays correct after midnight
     ''' while the window is open.

@@ -1,16 +1,12 @@
-Imports System.Threading
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class GINFO
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Both tooltips are created with New here rather than in the designer; separate ToolTip
-    ''' instances keep their own delay and display settings apart from ToolTip1.
+    ''' This tooltip is created with New here rather than in the designer; a separate ToolTip
+    ''' instance keeps its own delay and display settings apart from ToolTip1.
     ''' </summary>
     Dim oToolTip As New ToolTip
-    Dim oTooltip2 As New ToolTip
-    Dim KeyCode As Integer
     ''' <summary>
     ''' These public fields are readable and writable by any code holding a reference to the form.
     ''' String fields start as Nothing; comparing Nothing with "" using the = operator in Visual
