@@ -208,10 +208,10 @@ Partial Public Class GINFO
         PnlSuchen.Location = New System.Drawing.Point(174, 491)
         LstAll.SelectionMode = SelectionMode.None
     End Sub
-    Private Sub BeendenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BeendenToolStripMenuItem.Click
+    Private Sub ProgrammInfoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ProgrammInfoToolStripMenuItem.Click
         Info.Show()
     End Sub
-    Private Sub BeendenToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles BeendenToolStripMenuItem1.Click
+    Private Sub BeendenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BeendenToolStripMenuItem.Click
         Me.Close()
     End Sub
     Private Sub TSuchen_KeyDown(sender As Object, e As KeyEventArgs)

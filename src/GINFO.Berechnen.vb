@@ -22,16 +22,16 @@ Partial Public Class GINFO
         Dim tMonat(1000) As String
         Dim ZJahr As String
 
-        Dim tempxx As String
-        Dim x1 As String
+        Dim Vortext As String
+        Dim Pfad As String
         Dim STag As String
-        Dim xT As String
+        Dim Nachtext As String
         Dim WDT(1000) As Date
         Dim vKW(1000) As String
-        Dim Tag1 As String
-        Dim zEinsShort(1000) As String
-        Dim o As String
-        Dim ZT As Integer
+        Dim Zeile As String
+        Dim Satz(1000) As String
+        Dim Tage As String
+        Dim TageZurück As Integer
 
 
 
@@ -46,9 +46,9 @@ Partial Public Class GINFO
         LstVorschau.Items.Clear()
         LstV.Items.Clear()
         LstR.Items.Clear()
-        x1 = Application.StartupPath & "\Geburt.dat"
+        Pfad = Application.StartupPath & "\Geburt.dat"
 
-        ListBox_Read(LstAll, x1)
+        ListBox_Read(LstAll, Pfad)
 
 
         ' An empty Vdatum means today; otherwise the date chosen with the scrollbar is used.
@@ -86,14 +86,14 @@ Partial Public Class GINFO
             Monat = "01"
         End If
 
-        ' Flag is set by DatumAkuell to restore the real month. It is cleared at the end of this
-        ' method, so it affects one run only.
-        If Flag = True Then ''Datum wird auf heute gesetzt
+        ' AufHeuteGesetzt is set by DatumAkuell to restore the real month. It is cleared at the end
+        ' of this method, so it affects one run only.
+        If AufHeuteGesetzt = True Then ''Datum wird auf heute gesetzt
             Monat = MonatAkt  ' aktuelles Datum wiederherstellen
             LblMonatsliste.Text = "Geburtstage im  " & Date.Now.Date.ToString("MMMM")
         End If
 
-        If Flag1 = True Then
+        If MonatGeblättert = True Then
 
             LblMonatsliste.Text = "Geburtstage im Monat: " & Monat
         Else
@@ -113,11 +113,11 @@ Partial Public Class GINFO
 
         For p As Integer = 0 To LstAll.Items.Count - 1
 
-            zEinsShort(p) = LstAll.Items(p)
+            Satz(p) = LstAll.Items(p)
             ' The name starts at character 13, but Einfügen writes the date plus five spaces, so
             ' names read here keep three leading spaces; Edit trims them.
-            Namen(p) = Mid(zEinsShort(p), 13)
-            SDat(p) = Strings.Left(zEinsShort(p), 10)
+            Namen(p) = Mid(Satz(p), 13)
+            SDat(p) = Strings.Left(Satz(p), 10)
 
             Datum1(p) = SDat(p)
 
@@ -207,19 +207,19 @@ Partial Public Class GINFO
             If DateDiff(p) > 182 Then DateDiff(p) = DateAndTime.DateDiff("d", Datum, WDT(p).AddYears(-1))
             If DateDiff(p) < -182 Then DateDiff(p) = DateAndTime.DateDiff("d", Datum, WDT(p).AddYears(1))
 
-            tempxx = "  " & "Geburtstag hat    -> "
-            xT = " Tagen      :"
+            Vortext = "  " & "Geburtstag hat    -> "
+            Nachtext = " Tagen      :"
             STag = "   " & "in"
 
             '************** Vorschau-Block                                          Vorschaublock
 
             If DateDiff(p) <= 5 And DateDiff(p) > 0 Then
-                o = Str(DateDiff(p))
+                Tage = Str(DateDiff(p))
                 PnlVorschau.Visible = True
                 If DateDiff(p) = 1 Then
                     STag = "        morgen      :"
-                    xT = ""
-                    o = ""
+                    Nachtext = ""
+                    Tage = ""
 
 
 
@@ -228,7 +228,7 @@ Partial Public Class GINFO
 
                 If DateDiff(p) > 0 Then
 
-                    LstVorschau.Items.Add(tempxx & STag & o & xT & Namen(p))
+                    LstVorschau.Items.Add(Vortext & STag & Tage & Nachtext & Namen(p))
                     LstV.Items.Add(Namen(p))
                 End If
 
@@ -237,28 +237,26 @@ Partial Public Class GINFO
 
             '   ***********************************************   +/- Tage    aktuell Wochen
             If DateDiff(p) < 0 And DateDiff(p) >= -5 Then
-                o = Str(DateDiff(p))
-                ZT = Val(o)
-                ZT = Math.Abs(ZT)
+                Tage = Str(DateDiff(p))
+                TageZurück = Val(Tage)
+                TageZurück = Math.Abs(TageZurück)
                 PnlVorschau.Visible = True
-                tempxx = "  " & "Geburtstag hatte -> "
-                xT = " Tagen     :"
+                Vortext = "  " & "Geburtstag hatte -> "
+                Nachtext = " Tagen     :"
                 STag = "vor" & "  "
 
-                If ZT = 1 Then
+                If TageZurück = 1 Then
                     STag = "        gestern      :"
-                    xT = ""
-                    o = ""
-                    xT = ""
+                    Nachtext = ""
                 End If
 
                 If DateDiff(p) < 0 Then
-                    Tag1 = tempxx & STag & ZT & xT
-                    If ZT = 1 Then
-                        Tag1 = tempxx & STag & xT
+                    Zeile = Vortext & STag & TageZurück & Nachtext
+                    If TageZurück = 1 Then
+                        Zeile = Vortext & STag & Nachtext
                     End If
 
-                    LstVorschau.Items.Add(Tag1 & Namen(p))
+                    LstVorschau.Items.Add(Zeile & Namen(p))
                     LstR.Items.Add(Namen(p))
                 End If
             End If
@@ -323,8 +321,8 @@ Partial Public Class GINFO
         TLstWoche.Text = LstWoche.Items.Count
         TLstMonat.Text = LstMonat.Items.Count
 
-        Flag = False
-        Flag1 = False
+        AufHeuteGesetzt = False
+        MonatGeblättert = False
 
 
     End Sub ' Ende Berechnen
@@ -597,9 +595,9 @@ Partial Public Class GINFO
 
             DA = DatAkt
 
-            ' Setting Value raises ValueChanged, which already runs Berechnen with Flag still
-            ' False. The call below runs it again with Flag set. A value outside the scrollbar
-            ' range throws and is ignored.
+            ' Setting Value raises ValueChanged, which already runs Berechnen with AufHeuteGesetzt
+            ' still False. The call below runs it again with AufHeuteGesetzt set. A value outside the
+            ' scrollbar range throws and is ignored.
             HScrollBar1.Value = DateTime.Now.Date.ToOADate
 
         Catch ex As Exception
@@ -608,7 +606,7 @@ Partial Public Class GINFO
 
         BtnRechts.Text = ""
 
-        Flag = True
+        AufHeuteGesetzt = True
         VMonat = 0
         VWoche = 0
         Berechnen()

@@ -7,7 +7,7 @@ Partial Public Class GINFO
     Private Sub PicBoxR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicBoxR.Click
         HScrollBar1.Enabled = False
         BtnRechts.Text = "Aktuelles Datum"
-        Flag1 = True
+        MonatGeblättert = True
 
         ' No step past month 12; Berechnen is then skipped.
         If Monat > 11 Then Exit Sub
@@ -20,7 +20,7 @@ Partial Public Class GINFO
     Private Sub PicBoxL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicBoxL.Click
         HScrollBar1.Enabled = False
         BtnRechts.Text = "Aktuelles Datum"
-        Flag1 = True
+        MonatGeblättert = True
 
         ' No step back before January.
         If Monat = "01" Then Exit Sub

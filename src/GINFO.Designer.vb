@@ -112,9 +112,9 @@ Partial Class GINFO
         Me.Rechteck1 = New Microsoft.VisualBasic.PowerPacks.RectangleShape()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.InfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.BeendenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ProgrammInfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HilfeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.BeendenToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BeendenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ShapeContainer2 = New Microsoft.VisualBasic.PowerPacks.ShapeContainer()
         Me.RectangleShape3 = New Microsoft.VisualBasic.PowerPacks.RectangleShape()
         Me.RectangleShape2 = New Microsoft.VisualBasic.PowerPacks.RectangleShape()
@@ -1272,16 +1272,16 @@ Partial Class GINFO
         '
         'InfoToolStripMenuItem
         '
-        Me.InfoToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BeendenToolStripMenuItem, Me.HilfeToolStripMenuItem, Me.BeendenToolStripMenuItem1})
+        Me.InfoToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ProgrammInfoToolStripMenuItem, Me.HilfeToolStripMenuItem, Me.BeendenToolStripMenuItem})
         Me.InfoToolStripMenuItem.Name = "InfoToolStripMenuItem"
         Me.InfoToolStripMenuItem.Size = New System.Drawing.Size(40, 20)
         Me.InfoToolStripMenuItem.Text = "Info"
         '
-        'BeendenToolStripMenuItem
+        'ProgrammInfoToolStripMenuItem
         '
-        Me.BeendenToolStripMenuItem.Name = "BeendenToolStripMenuItem"
-        Me.BeendenToolStripMenuItem.Size = New System.Drawing.Size(120, 22)
-        Me.BeendenToolStripMenuItem.Text = "Info"
+        Me.ProgrammInfoToolStripMenuItem.Name = "ProgrammInfoToolStripMenuItem"
+        Me.ProgrammInfoToolStripMenuItem.Size = New System.Drawing.Size(120, 22)
+        Me.ProgrammInfoToolStripMenuItem.Text = "Info"
         '
         'HilfeToolStripMenuItem
         '
@@ -1289,11 +1289,11 @@ Partial Class GINFO
         Me.HilfeToolStripMenuItem.Size = New System.Drawing.Size(120, 22)
         Me.HilfeToolStripMenuItem.Text = "Hilfe"
         '
-        'BeendenToolStripMenuItem1
+        'BeendenToolStripMenuItem
         '
-        Me.BeendenToolStripMenuItem1.Name = "BeendenToolStripMenuItem1"
-        Me.BeendenToolStripMenuItem1.Size = New System.Drawing.Size(120, 22)
-        Me.BeendenToolStripMenuItem1.Text = "Beenden"
+        Me.BeendenToolStripMenuItem.Name = "BeendenToolStripMenuItem"
+        Me.BeendenToolStripMenuItem.Size = New System.Drawing.Size(120, 22)
+        Me.BeendenToolStripMenuItem.Text = "Beenden"
         '
         'ShapeContainer2
         '

@@ -15,10 +15,10 @@ Partial Public Class GINFO
             Call Berechnen()
         End If
     End Sub
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub GINFO_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DatAkt = Date.Now.Date
         Dim JahrAkt As String = Date.Now.Year
-        Flag = False
+        AufHeuteGesetzt = False
         ' Two-digit month, e.g. "03" for March.
         MonatAkt = Date.Now.Date.ToString("MM")
         ' An empty Vdatum falls back to today; otherwise the given date is used.

@@ -27,8 +27,8 @@ Partial Public Class GINFO
     ''' <summary>
     ''' Boolean fields start as False until assigned.
     ''' </summary>
-    Public Flag As Boolean
-    Public Flag1 As Boolean
+    Public AufHeuteGesetzt As Boolean
+    Public MonatGeblättert As Boolean
 
     ''' <summary>
     ''' InitializeComponent must run before any control field below is used, since every WithEvents

@@ -223,7 +223,7 @@ Public Class Aufgaben
         Starten(ZweiSaetze)
         Blaettern(tag)
 
-        Fenster.BeendenToolStripMenuItem.PerformClick()
+        Fenster.ProgrammInfoToolStripMenuItem.PerformClick()
         Dim infoBox = Application.OpenForms.OfType(Of Info)().Single()
         Assert.Equal(Heute.Day.ToString(), Fenster.LblDatum.Text)
         infoBox.Button1.PerformClick()
@@ -236,7 +236,7 @@ Public Class Aufgaben
         Assert.Contains("Einfügen", hilfe.TextBox1.Text)
         hilfe.BtnFHileBeenden.PerformClick()
 
-        Fenster.BeendenToolStripMenuItem1.PerformClick()
+        Fenster.BeendenToolStripMenuItem.PerformClick()
         Assert.True(Fenster.IsDisposed)
     End Sub
 End Class
