@@ -19,14 +19,8 @@ Partial Public Class GINFO
     Public Monat As String
     Public KW As String
     Public MonatAkt As String
-    ''' <summary>
-    ''' Integer fields start at 0 until assigned.
-    ''' </summary>
     Public VMonat As Integer
     Public VWoche As Integer
-    ''' <summary>
-    ''' Boolean fields start as False until assigned.
-    ''' </summary>
     Public AufHeuteGesetzt As Boolean
     Public MonatGeblättert As Boolean
 
